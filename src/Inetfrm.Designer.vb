@@ -277,6 +277,7 @@ Partial Class Inetfrm
         '
         'Timer2
         '
+        Me.Timer2.Interval = 1000
         '
         'Label2
         '

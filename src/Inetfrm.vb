@@ -125,7 +125,7 @@ Public Class Inetfrm
         End If
         ' After 15 completed cycles with a short interval, the interval floor is raised to five
         ' minutes.
-        If HScroll1.Minimum < 300 And Counter = trigger Then
+        If HScroll1.Minimum < 300 And Counter = trigger - 1 Then
             safecount = safecount + 1
             If safecount >= 15 Then
                 HScroll1.Minimum = 300
@@ -157,7 +157,7 @@ Public Class Inetfrm
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         trigger2 = HScroll2.Value
         counter2 = Val(Timer2.Tag) + 1
-        Timer2.Tag = counter2 + 1
+        Timer2.Tag = counter2
         Label2.Text = counter2
         If counter2 = trigger2 Then
             Timer2.Tag = 0
@@ -203,6 +203,8 @@ Public Class Inetfrm
         ' Basin heading rows start with a letter, so they are refused here and never fetched.
         If Asc(searchstring) >= 48 And Asc(searchstring) <= 57 Then
             ' The page arrives later through DocumentCompleted. This call only starts the load.
+            Timer2.Tag = 0
+            Timer2.Enabled = True
             WebBrowser1.Navigate(TxtURL.Text)
         Else
             Timer1.Enabled = False

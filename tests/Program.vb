@@ -1,6 +1,3 @@
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ''' <summary>
 ''' Starts the program through its own start (My.Application) on a thread of its own, in a
 ''' working folder of its own, and runs a test's steps once the main window is shown; then
@@ -24,6 +21,11 @@ Friend Module Program
             Return GageCheck.My.MyProject.Forms.Email
         End Get
     End Property
+
+    ''' <summary>Writes the water-data stand-in's readings file: lines of site,parameter,time,value.</summary>
+    Public Sub Readings(ParamArray lines As String())
+        File.WriteAllLines(Environment.GetEnvironmentVariable("GAGE_READINGS"), lines)
+    End Sub
 
     Public Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "gagecheck-" & Guid.NewGuid().ToString("N"))
