@@ -27,6 +27,11 @@ Friend Module Program
         File.WriteAllLines(Environment.GetEnvironmentVariable("GAGE_READINGS"), lines)
     End Sub
 
+    ''' <summary>The messages the mail server stand-in has received, oldest first.</summary>
+    Public Function Messages() As String()
+        Return Directory.GetFiles(Environment.GetEnvironmentVariable("GAGE_MAIL"), "*.txt").OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
+    End Function
+
     Public Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "gagecheck-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
