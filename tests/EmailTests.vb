@@ -1,7 +1,5 @@
 Public Class EmailTests
 
-    Private Shared ReadOnly Dyberry As String = "01429500," & ChrW(160) & "Dyberry Creek near Honesdale, PA" & ChrW(160)
-
     ''' <summary>Opens the Set-up Email Alert window and fills it in as a user does.</summary>
     Private Shared Sub SetUp(from As String, password As String, recipient As String)
         Main.EAlert.PerformClick()
@@ -61,8 +59,7 @@ Public Class EmailTests
     <Fact>
     Public Sub AStageAtTheWarningSendsOneAlertAndHalfAFootBelowClearsIt()
         Readings("01429500,00060,2026-12-15T08:00:00.000-05:00,840", "01429500,00065,2026-12-15T08:00:00.000-05:00,7.5")
-        Dim folder = NewFolder()
-        File.WriteAllLines(Path.Combine(folder, "inet.txt"), {Dyberry, "40", "wml2:value", "15", "", "7.5"})
+        Dim folder = Settings(Dyberry, "40", "wml2:value", "15", "", "7.5")
         Dim before = Messages().Length
         Run(Sub()
                 Mail.TxtFrom.Text = "gage@localhost"

@@ -5,6 +5,8 @@
 ''' </summary>
 Friend Module Program
 
+    Public ReadOnly Dyberry As String = "01429500," & ChrW(160) & "Dyberry Creek near Honesdale, PA" & ChrW(160)
+
     ''' <summary>The texts of the message boxes shown so far, in order.</summary>
     <ThreadStatic> Public Shown As List(Of String)
 
@@ -32,9 +34,16 @@ Friend Module Program
         Return Directory.GetFiles(Environment.GetEnvironmentVariable("GAGE_MAIL"), "*.txt").OrderBy(Function(f) f).Select(Function(f) File.ReadAllText(f)).ToArray()
     End Function
 
-    Public Function NewFolder() As String
+    Private Function NewFolder() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "gagecheck-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ''' <summary>A new working folder whose inet.txt holds these lines.</summary>
+    Public Function Settings(ParamArray lines As String()) As String
+        Dim folder = NewFolder()
+        File.WriteAllLines(Path.Combine(folder, "inet.txt"), lines)
         Return folder
     End Function
 

@@ -1,6 +1,5 @@
 Public Class RetrieveTests
 
-    Private Shared ReadOnly Dyberry As String = "01429500," & ChrW(160) & "Dyberry Creek near Honesdale, PA" & ChrW(160)
     Private Shared ReadOnly Trenton As String = "01463500," & ChrW(160) & "Delaware River at Trenton NJ" & ChrW(160) & "(Pennsylvania side)"
 
     ''' <summary>Picks a gage and retrieves its data as a user does; False if no page came.</summary>
@@ -65,8 +64,7 @@ Public Class RetrieveTests
     <Fact>
     Public Sub TheTimerFetchesAndParsesEachCycleUntilItIsTurnedOff()
         Readings("01429500,00060,2026-12-15T08:00:00.000-05:00,96.4", "01429500,00065,2026-12-15T08:00:00.000-05:00,2.31")
-        Dim folder = NewFolder()
-        File.WriteAllLines(Path.Combine(folder, "inet.txt"), {Dyberry, "40", "wml2:value", "15"})
+        Dim folder = Settings(Dyberry, "40", "wml2:value", "15")
         Run(Sub()
                 Main.Command5.PerformClick()
                 Assert.True(WaitFor(Function() File.Exists("inetgw.txt"), 17))
@@ -86,8 +84,7 @@ Public Class RetrieveTests
     <Fact>
     Public Sub After15CyclesUnderFiveMinutesTheIntervalFloorRisesToFiveMinutes()
         Readings("01429500,00060,2026-12-15T08:00:00.000-05:00,96.4", "01429500,00065,2026-12-15T08:00:00.000-05:00,2.31")
-        Dim folder = NewFolder()
-        File.WriteAllLines(Path.Combine(folder, "inet.txt"), {Dyberry, "40", "wml2:value", "15"})
+        Dim folder = Settings(Dyberry, "40", "wml2:value", "15")
         Run(Sub()
                 Assert.True(Retrieve(Dyberry))
                 Main.Command5.PerformClick()

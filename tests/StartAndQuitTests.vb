@@ -1,12 +1,9 @@
 Public Class StartAndQuitTests
 
-    Private Shared ReadOnly Dyberry As String = "01429500," & ChrW(160) & "Dyberry Creek near Honesdale, PA" & ChrW(160)
-
     <Fact>
     Public Sub StartRestoresTheSettingsFromInetTxt()
-        Dim folder = NewFolder()
-        File.WriteAllLines(Path.Combine(folder, "inet.txt"), {Dyberry, "40", "wml2:value", "150", "http://example.test/iv", "7.5",
-                           "For future use", "For future use", "gage@localhost", "", "me@localhost", "Dyberry alert", "This is only a test"})
+        Dim folder = Settings(Dyberry, "40", "wml2:value", "150", "http://example.test/iv", "7.5",
+                           "For future use", "For future use", "gage@localhost", "", "me@localhost", "Dyberry alert", "This is only a test")
         Run(Sub()
                 Assert.Equal(Dyberry, Main.ComboBox1.SelectedItem)
                 Assert.Equal("wml2:value", Main.Text4.Text)
