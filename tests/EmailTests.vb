@@ -65,6 +65,7 @@ Public Class EmailTests
                 Mail.TxtFrom.Text = "gage@localhost"
                 Mail.TxtPsswd.Text = "secret"
                 Mail.TxtTo.Text = "me@localhost"
+                Assert.True(Retrieve(Dyberry))
                 Main.Command5.PerformClick()
                 ' A tick of 100 ms in place of a second: the cycles count ticks, not time.
                 Main.Timer1.Interval = 100

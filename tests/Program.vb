@@ -77,6 +77,13 @@ Friend Module Program
         Return folder
     End Function
 
+    ''' <summary>Picks a gage and retrieves its data as a user does; False if no page came.</summary>
+    Public Function Retrieve(gage As String) As Boolean
+        Main.ComboBox1.SelectedItem = gage
+        Main.Command2.PerformClick()
+        Return WaitFor(Function() Not Main.Timer2.Enabled, 10)
+    End Function
+
     ''' <summary>Lets the program run until done() holds; False if seconds pass first.</summary>
     Public Function WaitFor(done As Func(Of Boolean), seconds As Double) As Boolean
         Dim giveUp = Date.Now.AddSeconds(seconds)

@@ -2,13 +2,6 @@ Public Class RetrieveTests
 
     Private Shared ReadOnly Trenton As String = "01463500," & ChrW(160) & "Delaware River at Trenton NJ" & ChrW(160) & "(Pennsylvania side)"
 
-    ''' <summary>Picks a gage and retrieves its data as a user does; False if no page came.</summary>
-    Private Shared Function Retrieve(gage As String) As Boolean
-        Main.ComboBox1.SelectedItem = gage
-        Main.Command2.PerformClick()
-        Return WaitFor(Function() Not Main.Timer2.Enabled, 10)
-    End Function
-
     <Fact>
     Public Sub RetrieveThenGetShowsEachGagesOwnReadings()
         Readings("01429500,00060,2026-12-15T08:00:00.000-05:00,96.4", "01429500,00065,2026-12-15T08:00:00.000-05:00,2.31",
