@@ -84,6 +84,11 @@ Friend Module Program
         Return WaitFor(Function() Not Main.Timer2.Enabled, 10)
     End Function
 
+    ''' <summary>How many readings the log, inetgw.txt, holds.</summary>
+    Public Function Logged() As Integer
+        Return If(File.Exists("inetgw.txt"), File.ReadAllLines("inetgw.txt").Length, 0)
+    End Function
+
     ''' <summary>Lets the program run until done() holds; False if seconds pass first.</summary>
     Public Function WaitFor(done As Func(Of Boolean), seconds As Double) As Boolean
         Dim giveUp = Date.Now.AddSeconds(seconds)

@@ -64,7 +64,7 @@ Public Class RetrieveTests
                 Assert.Equal({"2.31", "96.4"}, {Main.Text5.Text, Main.Text6.Text})
                 Readings("01429500,00060,2026-12-15T08:00:00.000-05:00,96.4", "01429500,00065,2026-12-15T08:00:00.000-05:00,2.31",
                          "01429500,00060,2026-12-15T08:15:00.000-05:00,131", "01429500,00065,2026-12-15T08:15:00.000-05:00,2.58")
-                Assert.True(WaitFor(Function() File.ReadAllLines("inetgw.txt").Length = 2, 17))
+                Assert.True(WaitFor(Function() Logged() = 2, 17))
                 Assert.Equal({"2.58", "131"}, {Main.Text5.Text, Main.Text6.Text})
                 Main.Command5.PerformClick()
                 Dim count = Main.TxtTimeCount.Text
@@ -83,10 +83,9 @@ Public Class RetrieveTests
                 Main.Command5.PerformClick()
                 ' A tick of 50 ms in place of a second: the cycles count ticks, not time.
                 Main.Timer1.Interval = 50
-                Dim cycles = Function() If(File.Exists("inetgw.txt"), File.ReadAllLines("inetgw.txt").Length, 0)
-                Assert.True(WaitFor(Function() cycles() = 14, 30))
+                Assert.True(WaitFor(Function() Logged() = 14, 30))
                 Assert.Equal(15, Main.HScroll1.Minimum)
-                Assert.True(WaitFor(Function() cycles() = 15, 5))
+                Assert.True(WaitFor(Function() Logged() = 15, 5))
                 Assert.Equal({300, 300}, {Main.HScroll1.Minimum, Main.HScroll1.Value})
                 Assert.Equal("5 min. 0 sec.", Main.LbLTimeSet.Text)
             End Sub, folder)
