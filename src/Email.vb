@@ -75,7 +75,13 @@ Public Class Email
                 TxtMessage.Text = "The warning level of " + WhatLevel + " feet was reached on " + WhatTime
             End If
 
-            message = New Net.Mail.MailMessage(TxtFrom.Text, TxtTo.Text, TxtSubject.Text, TxtMessage.Text)
+            Try
+                message = New Net.Mail.MailMessage(TxtFrom.Text, TxtTo.Text, TxtSubject.Text, TxtMessage.Text)
+            Catch k As FormatException
+                Me.UseWaitCursor = False
+                MessageBox.Show(k.Message, "Email Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
 
             smtp.EnableSsl = True
 

@@ -201,7 +201,7 @@ Public Class Inetfrm
 
         searchstring = Strings.Left(bingo, 1)
         ' Basin heading rows start with a letter, so they are refused here and never fetched.
-        If Asc(searchstring) >= 48 And Asc(searchstring) <= 57 Then
+        If searchstring <> "" AndAlso (Asc(searchstring) >= 48 And Asc(searchstring) <= 57) Then
             ' The page arrives later through DocumentCompleted. This call only starts the load.
             Timer2.Tag = 0
             Timer2.Enabled = True
@@ -274,7 +274,7 @@ Public Class Inetfrm
             Exit Sub
         End If
 
-        For i = 1 To 75 '06/09/2014 - should fix the longer string that needs to be deciphered.
+        For i = 1 To Len(bingo) '06/09/2014 - should fix the longer string that needs to be deciphered.
 
             'Scans the string for all the numbers in the line and compiles a new value called finish.
             isnumber = Mid(bingo, i, 1)
@@ -282,7 +282,7 @@ Public Class Inetfrm
             If Asc(isnumber) >= 48 And Asc(isnumber) <= 57 Then finish = finish & isnumber
 
         Next
-        For i = 1 To 75 '06/09/2014 - should fix the longer string that needs to be deciphered.
+        For i = 1 To Len(bingo2) '06/09/2014 - should fix the longer string that needs to be deciphered.
 
             'Scans the string for all the numbers in the line and compiles a new value called finish2.
             isnumber = Mid(bingo2, i, 1)

@@ -43,14 +43,17 @@ Public Class EmailTests
     End Sub
 
     <Fact>
-    Public Sub WithNoServerAnsweringTheErrorBoxShowsTheStatusCode()
+    Public Sub AnAddressWithoutAnAtSignOrNoServerAnsweringShowsAnErrorBox()
         Dim before = Messages().Length
         Run(Sub()
+                SetUp("gage", "secret", "me@localhost")
+                Mail.Button1.PerformClick()
+                Assert.False(Mail.UseWaitCursor)
                 ' No server answers for a host name that cannot be looked up: a label over 63
                 ' characters is refused before any query is sent.
                 SetUp("gage@" & New String("x"c, 64) & ".test", "secret", "me@localhost")
                 Mail.Button1.PerformClick()
-                Assert.Equal({"GeneralFailure"}, Shown)
+                Assert.Equal({"The specified string is not in the form required for an e-mail address.", "GeneralFailure"}, Shown)
                 Assert.Equal("", Main.ToolStripStatusLabel1.Text)
             End Sub)
         Assert.Equal(before, Messages().Length)

@@ -18,6 +18,11 @@ Public Class ResultsTests
                 Dim log = File.ReadAllLines("inetgw.txt")
                 Assert.Equal(2, log.Length)
                 Assert.Equal(String.Format("{0,12}{1,12}{2,12}", Main.LblTimeDate.Text, "3.12", "850"), log(1))
+                ' A page whose lines end soon after the value.
+                Main.Text4.Text = "<value>"
+                File.WriteAllLines("xml.txt", {"<value>790</value>", "<value>2.9</value>"})
+                Main.Command3.PerformClick()
+                Assert.Equal({"2.9", "790"}, {Main.Text5.Text, Main.Text6.Text})
                 Assert.Empty(Shown)
             End Sub)
     End Sub

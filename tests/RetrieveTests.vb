@@ -20,11 +20,14 @@ Public Class RetrieveTests
     End Sub
 
     <Fact>
-    Public Sub ABasinHeadingIsRefusedAndNothingIsFetched()
+    Public Sub ABasinHeadingOrAnEmptyEntryIsRefusedAndNothingIsFetched()
         Run(Sub()
+                Main.ComboBox1.SelectedIndex = -1
+                Main.ComboBox1.Text = ""
+                Main.Command2.PerformClick()
                 Main.ComboBox1.SelectedItem = "Lehigh River Basin"
                 Main.Command2.PerformClick()
-                Assert.Equal({"There is no valid Gage number selected. You need to re-select or re-enter a valid USGS Gage number."}, Shown)
+                Assert.Equal(Enumerable.Repeat("There is no valid Gage number selected. You need to re-select or re-enter a valid USGS Gage number.", 2), Shown)
                 Assert.False(Main.Timer2.Enabled)
                 WaitFor(Function() False, 1)
                 Assert.False(File.Exists("xml.txt"))
