@@ -343,16 +343,16 @@ Public Class Inetfrm
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to HScroll2 despite its name. It updates the time-out label.
+    ''' Updates the time-out label.
     ''' </summary>
-    Private Sub HScroll1_Scroll(sender As Object, e As ScrollEventArgs) Handles HScroll2.Scroll
+    Private Sub HScroll2_Scroll(sender As Object, e As ScrollEventArgs) Handles HScroll2.Scroll
         Label9.Text = "Time out after " & HScroll2.Value & " sec."
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to HScroll1 despite its name. It shows the polling interval.
+    ''' Shows the polling interval.
     ''' </summary>
-    Private Sub HScroll2_Scroll(sender As Object, e As ScrollEventArgs) Handles HScroll1.Scroll
+    Private Sub HScroll1_Scroll(sender As Object, e As ScrollEventArgs) Handles HScroll1.Scroll
 
         timeval = HScroll1.Value
         If timeval <= 60 Then LbLTimeSet.Text = timeval & " sec."
@@ -367,7 +367,7 @@ Public Class Inetfrm
     ''' This overwrites xml.txt with the page just loaded. Command3 parses this file, so parsing
     ''' before the load completes reads the previous download.
     ''' </summary>
-    Private Sub WebBrowser1_DocumentCompleted_1(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         Dim sw As New System.IO.StreamWriter("xml.txt")
         Timer2.Enabled = False
         sw.Write(WebBrowser1.DocumentText)
