@@ -11,10 +11,6 @@ Public Class Email
 
     Private Property finish As String
 
-    Dim testaddress As String
-    Dim fromaddress As String
-    Dim password As String
-
     Dim WhatTime As String
     Dim WhatLevel As String
 
@@ -29,12 +25,9 @@ Public Class Email
             Me.UseWaitCursor = True
 
 
-            testaddress = TxtFrom.Text
-
-
             For l = 1 To Len(TxtFrom.Text)
-                isnumber = Mid(testaddress, l, 1)
-                If Asc(isnumber) = Asc("@") Then finish = Mid(testaddress, l + 1, 100)
+                isnumber = Mid(TxtFrom.Text, l, 1)
+                If Asc(isnumber) = Asc("@") Then finish = Mid(TxtFrom.Text, l + 1, 100)
             Next
 
             ' Uppercased so the provider checks below match whatever case was typed.
@@ -85,10 +78,7 @@ Public Class Email
 
             smtp.EnableSsl = True
 
-            fromaddress = TxtFrom.Text
-            password = TxtPsswd.Text
-
-            smtp.Credentials = New System.Net.NetworkCredential(fromaddress, password)     '(user, password)
+            smtp.Credentials = New System.Net.NetworkCredential(TxtFrom.Text, TxtPsswd.Text)     '(user, password)
             ' 15000 ms is 15 seconds.
             smtp.Timeout = 15000
 

@@ -2,7 +2,6 @@ Public Class Inetfrm
 
     Private Property Counter As Integer
     Private Property dontwrite As Object
-    Dim testurl As String
     Dim Stageval As Double
     Dim Warnval As Double
 
@@ -31,13 +30,12 @@ Public Class Inetfrm
             Dim sr As New System.IO.StreamReader("inet.txt")
 
             Dim blank, time
-            Dim combo, url, warn, dum1, dum2, from, dum3, dum30 As String
+            Dim combo, dum1, dum2, dum3, dum30 As String
             combo = sr.ReadLine()
             If combo = "" Then combo = "USGS Stream Gages for Pennsylvania,"
             ComboBox1.SelectedItem = combo
             blank = sr.ReadLine()
-            url = sr.ReadLine()
-            Text4.Text = url
+            Text4.Text = sr.ReadLine()
             time = sr.ReadLine()
             ' HScroll1 accepts only values from its Minimum up to 3600, so a stored value outside
             ' that range throws here.
@@ -51,17 +49,13 @@ Public Class Inetfrm
                 LbLTimeSet.Text = minutes & " min. " & seconds & " sec."
             End If
             TxtURL.Text = sr.ReadLine()
-            warn = sr.ReadLine()
-            TxtWarning.Text = warn
+            TxtWarning.Text = sr.ReadLine()
             dum1 = sr.ReadLine()
             dum2 = sr.ReadLine()
-            from = sr.ReadLine()
-            Email.TxtFrom.Text = from
+            Email.TxtFrom.Text = sr.ReadLine()
             dum3 = sr.ReadLine()
-            Dim toloc = sr.ReadLine()
-            Email.TxtTo.Text = toloc
-            Dim subject = sr.ReadLine()
-            Email.TxtSubject.Text = subject
+            Email.TxtTo.Text = sr.ReadLine()
+            Email.TxtSubject.Text = sr.ReadLine()
             dum30 = sr.ReadLine()
             sr.Close()
             sr.Dispose()
@@ -192,8 +186,7 @@ Public Class Inetfrm
         Next
         TxtURL.Text = "http://waterservices.usgs.gov/nwis/iv/?format=waterml,2.0&sites=" & finish & "&parameterCd=00060,00065"
 
-        testurl = TxtURL.Text
-        If Strings.Left(testurl, 29) <> "http://waterservices.usgs.gov" Then
+        If Strings.Left(TxtURL.Text, 29) <> "http://waterservices.usgs.gov" Then
             Timer1.Enabled = False
             MsgBox("No valid web address - you need to re-select or re-enter a valid USGS Gage number.")
             Return
