@@ -1,4 +1,3 @@
-Imports System.Net.Mime.MediaTypeNames
 Imports System.Net.Mail
 Imports System
 
